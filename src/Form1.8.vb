@@ -1032,4 +1032,65 @@ Partial Public Class Form1
         MsgBox(txt)
     End Sub
 
+    ''' <summary>
+    ''' Writes the unit's Mode, then "register word" for every register that the mode lets the user
+    ''' change and whose display shows a word. 40006 to 40008 are the link's own settings and stay out.
+    ''' </summary>
+    Private Sub SaveToFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToFile.Click
+        Dim Dialog As New SaveFileDialog
+        If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim txt As String = CStr(Mode) + vbCrLf
+        For n = 1 To 250
+            Dim Input As Control = Me.Controls("Reg_" + CStr(40000 + n) + "N")
+            ' Characters 10 to 13 of the display hold the word; "Used by firmware version" leaves them blank.
+            If Input IsNot Nothing AndAlso Input.Visible AndAlso (n < 6 Or n > 8) Then
+                Dim Word As String = Mid(Me.Controls("Reg_" + CStr(40000 + n)).Text, 10, 4)
+                If Len(Trim(Word)) = 4 Then txt = txt + CStr(40000 + n) + " " + Word + vbCrLf
+            End If
+        Next
+        System.IO.File.WriteAllText(Dialog.FileName, txt)
+    End Sub
+
+    Private Sub OpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFile.Click
+        Dim Dialog As New OpenFileDialog
+        If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim Lines() As String = System.IO.File.ReadAllLines(Dialog.FileName)
+        ReDim Register(250)
+        Mode_file = Val(Lines(0))
+        For n = 1 To UBound(Lines)
+            If Len(Lines(n)) >= 10 Then Register(Val(Mid(Lines(n), 1, 5)) - 40000) = Mid(Lines(n), 7, 4)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes every word of the opened file into the unit, with the telegram that the Set buttons
+    ''' send, when the file's mode is the unit's mode; then reads both holding blocks back.
+    ''' </summary>
+    Private Sub SaveToRegisters_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToRegisters.Click
+        If Mode_file = 10 Then
+            MsgBox("No file opened - please open a file first")
+            Exit Sub
+        End If
+        If Mode_file <> Mode Then
+            MsgBox("The file is for mode " + CStr(Mode_file) + " but the InClimate is in mode " + CStr(Mode) + " - nothing saved")
+            Exit Sub
+        End If
+        If Not Buzy Then
+            Buzy = True
+            Saving.Visible = True
+            Progress.Visible = True
+            For n = 1 To 250
+                If Register(n) IsNot Nothing Then
+                    Progress.Text = CStr(40000 + n)
+                    SendTelegram(Adress + "10" + HexTekst(n - 1) + "000102" + Register(n))
+                End If
+            Next
+            LaesReg_40001_401xx()
+            Laesreg_40201_402xx()
+            Saving.Visible = False
+            Progress.Visible = False
+            Buzy = False
+        End If
+    End Sub
+
 End Class

@@ -1,12 +1,11 @@
-Imports System.IO
-Imports System.Reflection
-Imports WindowsApplication1
-
 ' Helpers for the tests that run the program against the unit stand-in; the test command runs
 ' them through stubs/with-unit.sh, which names the stand-in's unit file in UNIT_FILE.
 Module UnitLink
     ReadOnly UnitFile As String = Environment.GetEnvironmentVariable("UNIT_FILE")
-    ReadOnly DefaultUnit As String = File.ReadAllText(UnitFile)
+    Public ReadOnly DefaultUnit As String = File.ReadAllText(UnitFile)
+    Public Const Mode4Inputs As String = "40003 40004 40006 40007 40008 40009 40010 40011 40012 40013 " &
+        "40014 40015 40016 40017 40018 40019 40020 40021 40022 40023 40024 40025 40026 40027 40028 " &
+        "40029 40030 40031 40032 40033 40034 40035 40036 40037 40038 40204 40205 40207 40208 40209"
 
     ' Puts the unit into the state of stubs/unit.txt with these "register value" lines on top.
     Sub SetUnit(ParamArray Lines As String())
@@ -34,6 +33,38 @@ Module UnitLink
         UiThread.Join()
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
+
+    ' Runs Action while answering what it opens as a user would: each message box is read and
+    ' closed, and a file dialog is given FileName and its Save or Open button clicked.
+    Function Answering(Action As Action, Optional FileName As String = Nothing) As List(Of String)
+        Dim Messages As New List(Of String)
+        Using Answerer As New Timer With {.Interval = 100}
+            AddHandler Answerer.Tick,
+                Sub()
+                    For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        If Open.GetType().Name = "MessageBoxForm" Then
+                            Messages.Add(Open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Open))
+                            Open.Close()
+                        ElseIf Open.GetType().Name = "DialogForm" Then
+                            Dim Boxes = Inside(Open).OfType(Of ComboBox).OrderBy(Function(c) c.Top).ToList()
+                            Boxes(Boxes.Count - 2).Text = FileName
+                            Inside(Open).OfType(Of Button).First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+                        End If
+                    Next
+                End Sub
+            Answerer.Start()
+            Action()
+        End Using
+        Return Messages
+    End Function
+
+    Function Inside(Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Inside(c)))
+    End Function
+
+    Function Click(Form As Form1, Name As String, Optional FileName As String = Nothing) As List(Of String)
+        Return Answering(Sub() CType(Box(Form, Name), Button).PerformClick(), FileName)
+    End Function
 
     Function Box(Form As Form1, Name As String) As Control
         Return Form.Controls(Name)

@@ -955,8 +955,8 @@ Partial Public Class Form1
         ' Both flags are cleared before the first read, so the first timer tick is not skipped.
         Buzy = False
         Wait = False
-        LaesReg_30001_30010()
         LaesReg_40001_401xx()
+        LaesReg_30001_30010()
         Laesreg_40201_402xx()
 
         StilMode()
@@ -991,8 +991,8 @@ Partial Public Class Form1
             ' shown as hex and, through Val("&H" + Adress), as decimal; for example, "1F" shows as
             ' 1F/31.
             MsgBox("Baud(hbaud)=" + Baud + "     Parity=" + Str(Parity) + "     Comport=" + Str(ActiveComPort) + "      Adress(Hex/Decimal)=" + Adress + "/" + CStr(Val("&H" + Adress)))
-            LaesReg_30001_30010()
             LaesReg_40001_401xx()
+            LaesReg_30001_30010()
             Laesreg_40201_402xx()
             Buzy = False
         End If
@@ -1010,8 +1010,8 @@ Partial Public Class Form1
 
         If Not Buzy Then
             Buzy = True
-            LaesReg_30001_30010()
             LaesReg_40001_401xx()
+            LaesReg_30001_30010()
             Laesreg_40201_402xx()
             StilMode()
             Buzy = False

@@ -66,6 +66,42 @@ Module UnitLink
         Return Answering(Sub() CType(Box(Form, Name), Button).PerformClick(), FileName)
     End Function
 
+    ' The four hex digits that register Register's display box shows.
+    Function Word(Form As Form1, Register As Integer) As String
+        Return Mid(Box(Form, "Reg_" & Register).Text, 10, 4)
+    End Function
+
+    ' Enters register Register's input box as a user does; returns the messages that shows.
+    Function Enter(Form As Form1, Register As Integer) As List(Of String)
+        Return Answering(Sub() Form.ActiveControl = Box(Form, "Reg_" & Register & "N"))
+    End Function
+
+    ' Enters register Register's input box, types Value and clicks its Set button; returns the
+    ' messages that the click shows.
+    Function SetRegister(Form As Form1, Register As Integer, Value As String) As List(Of String)
+        Enter(Form, Register)
+        Box(Form, "Reg_" & Register & "N").Text = Value
+        Return Click(Form, "Button" & (Register - 40000))
+    End Function
+
+    Function ShownSetButtons(Form As Form1) As String
+        Return String.Join(" ", Form.Controls.OfType(Of Button).Where(Function(b) b.Visible And b.Name Like "Button#*").Select(Function(b) b.Name).ToArray())
+    End Function
+
+    ' Lets the program's own message loop run for Seconds.
+    Sub Pump(Seconds As Double)
+        Dim Until As Date = Now.AddSeconds(Seconds)
+        Do While Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ' A private field of the form, such as the Baud or Parity that its telegrams use.
+    Function Field(Form As Form1, Name As String) As Object
+        Return GetType(Form1).GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Form)
+    End Function
+
     Function Box(Form As Form1, Name As String) As Control
         Return Form.Controls(Name)
     End Function

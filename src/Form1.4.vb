@@ -5,7 +5,8 @@ Partial Public Class Form1
         Dim Data As String
         ' Querying address 00 and keeping the first two reply characters gives the controller's
         ' own address, which the next telegram is sent to.
-        Adress = Mid(SendTelegram("00040000000B"), 1, 2)
+        Data = SendTelegram("00040000000B")
+        If Data <> "Checksum fejlede" Then Adress = Mid(Data, 1, 2)
         ' Function 04 reads input registers from 0000, count 000B = 11, so 30001 to 30011. The
         ' reply data starts at character 7, four hex characters per register, so register 3000n
         ' starts at 7 + 4*(n-1), e.g. 30011 at 47.
@@ -34,10 +35,11 @@ Partial Public Class Form1
             Mode = Val("&H" & Mid(Data, 43, 4))
             Reg_30011.Text = "30011    " & Mid(Data, 47, 4) & Space(Val("&H" & Mid(Data, 47, 4))) & Val("&H" & Mid(Data, 47, 4)) & "  Potentiometer value"
             If Ver >= 7200 Then
+                Data = SendTelegram("00040000000B")
+                If Data <> "Checksum fejlede" Then Adress = Mid(Data, 1, 2)
+                ' Count 000C = 12 adds 30012, whose data starts at character 51.
+                Data = SendTelegram(Adress & "040000000C")
                 If Data <> "Checksum fejlede" Then
-                    Adress = Mid(SendTelegram("00040000000B"), 1, 2)
-                    ' Count 000C = 12 adds 30012, whose data starts at character 51.
-                    Data = SendTelegram(Adress & "040000000C")
                     Reg_30012.Text = "30012    " & Mid(Data, 51, 4) & Space(Val("&H" & Mid(Data, 51, 4))) & Val("&H" & Mid(Data, 51, 4)) & "  Digital Input Value"
                 End If
             Else

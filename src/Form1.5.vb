@@ -10,7 +10,8 @@ Partial Public Class Form1
     Sub LaesReg_40001_401xx()
         Dim Telegram As String
         'Læs registrene 40001 til 40016
-        Adress = Mid(SendTelegram("000300000010"), 1, 2)
+        Telegram = SendTelegram("000300000010")
+        If Telegram <> "Checksum fejlede" Then Adress = Mid(Telegram, 1, 2)
         ' Each request is hex text: address, function 03, four-digit start offset, four-digit
         ' register count. The first request goes to address 00, and the address in the reply is
         ' reused for all following requests. Offset 0000 is 40001, and 0010 hex asks for 16

@@ -9,9 +9,10 @@ Partial Public Class Form1
     Public Sub Laesreg_40201_402xx()
         ' Request 9 registers from offset 00C8 at address 00. The first two hex digits of the
         ' reply are the address of the unit that answered, and every later telegram uses it.
-        Adress = Mid(SendTelegram("000300C80009"), 1, 2)     'Adress aflæses.
+        Dim Reg As String = SendTelegram("000300C80009")
+        If Reg <> "Checksum fejlede" Then Adress = Mid(Reg, 1, 2)     'Adress aflæses.
         ' Offset 00C8 is 200, so 40001 + 200 = 40201. Nine registers cover 40201 to 40209.
-        Dim Reg As String = SendTelegram(Adress + "0300C80009")
+        Reg = SendTelegram(Adress + "0300C80009")
         ' This text must match the failure text set in SendTelegram exactly, or a bad reply would
         ' be decoded as data.
         If Reg <> "Checksum fejlede" Then
@@ -56,6 +57,9 @@ Partial Public Class Form1
         maxcom = px.Length
         ' ActiveComPort is an index into the GetPortNames list, not a COM number.
         Com_port = ActiveComPort
+        ' Without a valid reply to this telegram, the caller gets the failure text, never an
+        ' earlier reply.
+        SvarTekst = "Checksum fejlede"
 
         Try
             ' The port is opened and closed again for every telegram by the Using block.

@@ -1,7 +1,7 @@
 ' Stand-in for the InClimate unit, a device that can't be had here. It answers Modbus RTU requests
 ' on the serial port named first on its command line, from registers kept as 16-bit words and
 ' loaded from the unit file named second: lines of "register value" (decimal). The file is loaded
-' again whenever its text changes.
+' again whenever its text changes. An empty unit file stands for an empty socket: no answer at all.
 Module UnitStandIn
     Dim InputRegisters(11) As Integer      ' 30001 to 30012
     Dim HoldingRegisters(249) As Integer   ' 40001 to 40250
@@ -53,6 +53,7 @@ Module UnitStandIn
         If Length < 8 Then Return Nothing
         If Crc(Request, Length - 2) <> Request(Length - 2) + 256 * Request(Length - 1) Then Return Nothing
         LoadUnitFile()
+        If LoadedText = "" Then Return Nothing
         Dim Own As Integer = HoldingRegisters(6)   ' 40007, the unit's address
         If Request(0) <> 0 And Request(0) <> Own Then Return Nothing
         Dim Start As Integer = 256 * Request(2) + Request(3)

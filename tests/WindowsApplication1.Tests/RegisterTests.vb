@@ -7,6 +7,10 @@ Public Class RegisterTests
                 SetUnit("40007 5", "30001 240")
                 Assert.Equal({"Baud(hbaud)=96     Parity= 0     Comport= 0      Adress(Hex/Decimal)=05/5"}, Click(Form, "FindUnit"))
                 Assert.Equal("00F0", Word(Form, 30001))
+                RemoveUnit()
+                Assert.StartsWith("InClimate not found", Click(Form, "FindUnit").First())
+                Assert.Equal("00F0", Word(Form, 30001))
+                Assert.Equal("1C20", Word(Form, 40005))
             End Sub)
     End Sub
 
@@ -18,6 +22,10 @@ Public Class RegisterTests
                 Click(Form, "RefreshData")
                 Assert.Equal("00F0", Word(Form, 30001))
                 Assert.Equal("40003 40006 40007 40008 40036", ShownInputs(Form))
+                RemoveUnit()
+                Click(Form, "RefreshData")
+                Assert.Equal("00F0", Word(Form, 30001))
+                Assert.Equal("1C20", Word(Form, 40005))
             End Sub)
     End Sub
 

@@ -12,6 +12,11 @@ Module UnitLink
         File.WriteAllText(UnitFile, DefaultUnit & vbLf & Join(Lines, vbLf) & vbLf)
     End Sub
 
+    ' Takes the unit off the socket: the stand-in keeps silent while its unit file is empty.
+    Sub RemoveUnit()
+        File.WriteAllText(UnitFile, "")
+    End Sub
+
     ' Runs Test on a thread of its own, with Form1 shown as the program's start shows it after the
     ' unit was put into the state Unit; the form and its refresh timer end with the thread.
     Sub WithProgram(Test As Action(Of Form1), ParamArray Unit As String())

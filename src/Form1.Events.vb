@@ -678,7 +678,6 @@ Partial Public Class Form1
         Dim NumberPorts As Integer
         Dim Index As Integer
         Dim k As Integer
-        Dim EightByteCheck As Integer
 
         PortList = IO.Ports.SerialPort.GetPortNames()
         NumberPorts = PortList.Length
@@ -729,12 +728,10 @@ Partial Public Class Form1
                     Index = 0
                     ''''REG 0003 UD='4'     PT='1'-239   Slave Adress----------------------
                     'Decode String fra Hex til Byte's
-                    EightByteCheck = Len("00040000000931DD")
-
-                    ' EightByteCheck is 16, so k runs 1, 3, ..., 15 and each pair of hex
+                    ' The text is 16 characters, so k runs 1, 3, ..., 15 and each pair of hex
                     ' characters becomes one byte in OutData(0) to OutData(7). Index ends at 8,
                     ' which is the byte count written below.
-                    For k = 1 To EightByteCheck Step 2
+                    For k = 1 To Len("00040000000931DD") Step 2
                         OutData(Index) = Val("&H" + Mid("00040000000931DD", k, 2))
                         Index = Index + 1
                     Next
@@ -923,7 +920,7 @@ Partial Public Class Form1
         Reg_40209N.Enabled = False
     End Sub
 
-    Private Sub TimerEventHandler(ByVal obj As Object, ByVal ergs As EventArgs)
+    Private Sub TimerEventHandler(ByVal obj As Object, ByVal e As EventArgs)
         ' Wait is set while a register field has focus, and Buzy is set while another handler is
         ' reading. Either one makes this tick do nothing; the tick is not queued for later.
         If Not Wait And Not Buzy Then
@@ -961,12 +958,12 @@ Partial Public Class Form1
 
         StilMode()
 
-        Dim t As New System.Windows.Forms.Timer()
+        Dim RefreshTimer As New System.Windows.Forms.Timer()
         ' The view refreshes every 7 seconds. Each tick rereads only registers 30001 to 30010. The
         ' 40001 and 40201 groups are read only at load, on Find unit and on Refresh.
-        t.Interval = 7000
-        t.Enabled = True
-        AddHandler t.Tick, AddressOf TimerEventHandler
+        RefreshTimer.Interval = 7000
+        RefreshTimer.Enabled = True
+        AddHandler RefreshTimer.Tick, AddressOf TimerEventHandler
 
     End Sub
 

@@ -53,11 +53,9 @@ Partial Class Form1
     Public Function Space(ByVal streng As String) As String
 
 
-        Dim Long1 As Integer
-        Long1 = Len(streng)
         Dim Out As String = ""
         ' For text of six or more characters the loop never runs and the result is empty.
-        For c = 0 To 5 - Long1
+        For c = 0 To 5 - Len(streng)
             Out = Out + " "
         Next
 

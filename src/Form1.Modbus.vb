@@ -49,21 +49,16 @@ Partial Public Class Form1
         Dim ChkSumCalc As String
         Dim L_hex As Integer
         Dim T As Integer
-        Dim Com_port As Integer
-        Dim maxcom As Integer
-        Dim px() As String = System.IO.Ports.SerialPort.GetPortNames
+        Dim PortList() As String = System.IO.Ports.SerialPort.GetPortNames
 
 
-        maxcom = px.Length
-        ' ActiveComPort is an index into the GetPortNames list, not a COM number.
-        Com_port = ActiveComPort
         ' Without a valid reply to this telegram, the caller gets the failure text, never an
         ' earlier reply.
         SvarTekst = "Checksum fejlede"
 
         Try
             ' The port is opened and closed again for every telegram by the Using block.
-            Using com As System.IO.Ports.SerialPort = My.Computer.Ports.OpenSerialPort(px(Com_port))
+            Using com As System.IO.Ports.SerialPort = My.Computer.Ports.OpenSerialPort(PortList(ActiveComPort))
                 With com
 
                     .DataBits = 8

@@ -13,15 +13,15 @@ Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
+            Dim telegram As String
             ' Each telegram is Adress, then 10, the register offset in four hex digits, 0001 and
             ' 02, then the value. The offset is the register number minus 40001: 40024 - 40001 =
             ' 23 = hex 0017. This is a Modbus write-multiple-registers request (function hex 10)
             ' for one register of two bytes, so the value must fit in 16 bits; every range checked
             ' in this form, from -500 up to 1200, does.
-            x = Adress & "100017000102" & HexTekstSigned(Reg_40024N.Text)
+            telegram = Adress & "100017000102" & HexTekstSigned(Reg_40024N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             ' Registers of the 400xx block are read back with LaesReg_40001_401xx, and those of
             ' 402xx with Laesreg_40201_402xx. Each handler reads back the block its register
             ' belongs to. The read-back runs before Nulstil, which empties the input fields.
@@ -42,10 +42,10 @@ Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100018000102" & HexTekstSigned(Reg_40025N.Text)
+            Dim telegram As String
+            telegram = Adress & "100018000102" & HexTekstSigned(Reg_40025N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -69,10 +69,10 @@ Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100019000102" & HexTekstSigned(Reg_40026N.Text)
+            Dim telegram As String
+            telegram = Adress & "100019000102" & HexTekstSigned(Reg_40026N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -93,10 +93,10 @@ Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "10001A000102" & HexTekstSigned(Reg_40027N.Text)
+            Dim telegram As String
+            telegram = Adress & "10001A000102" & HexTekstSigned(Reg_40027N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -117,10 +117,10 @@ Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "10001B000102" & HexTekstSigned(Reg_40028N.Text)
+            Dim telegram As String
+            telegram = Adress & "10001B000102" & HexTekstSigned(Reg_40028N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -141,10 +141,10 @@ Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "10001C000102" & HexTekstSigned(Reg_40029N.Text)
+            Dim telegram As String
+            telegram = Adress & "10001C000102" & HexTekstSigned(Reg_40029N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -165,10 +165,10 @@ Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "10001D000102" & HexTekstSigned(Reg_40030N.Text)
+            Dim telegram As String
+            telegram = Adress & "10001D000102" & HexTekstSigned(Reg_40030N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -189,10 +189,10 @@ Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "10001E000102" & HexTekstSigned(Reg_40031N.Text)
+            Dim telegram As String
+            telegram = Adress & "10001E000102" & HexTekstSigned(Reg_40031N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -210,10 +210,10 @@ Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "10001F000102" & HexTekstSigned(Reg_40032N.Text)
+            Dim telegram As String
+            telegram = Adress & "10001F000102" & HexTekstSigned(Reg_40032N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -230,10 +230,10 @@ Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100020000102" & HexTekstSigned(Reg_40033N.Text)
+            Dim telegram As String
+            telegram = Adress & "100020000102" & HexTekstSigned(Reg_40033N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -251,10 +251,10 @@ Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100021000102" & HexTekstSigned(Reg_40034N.Text)
+            Dim telegram As String
+            telegram = Adress & "100021000102" & HexTekstSigned(Reg_40034N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -277,10 +277,10 @@ Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100022000102" & HexTekstSigned(Reg_40035N.Text)
+            Dim telegram As String
+            telegram = Adress & "100022000102" & HexTekstSigned(Reg_40035N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -298,10 +298,10 @@ Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100023000102" & HexTekstSigned(Reg_40036N.Text)
+            Dim telegram As String
+            telegram = Adress & "100023000102" & HexTekstSigned(Reg_40036N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -319,10 +319,10 @@ Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100024000102" & HexTekstSigned(Reg_40037N.Text)
+            Dim telegram As String
+            telegram = Adress & "100024000102" & HexTekstSigned(Reg_40037N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -340,10 +340,10 @@ Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.Even
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "100025000102" & HexTekstSigned(Reg_40038N.Text)
+            Dim telegram As String
+            telegram = Adress & "100025000102" & HexTekstSigned(Reg_40038N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -361,16 +361,16 @@ Private Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
+            Dim telegram As String
             ' The 402xx block follows the same rule: 40201 - 40001 = 200 = hex C8, and 40209 gives
             ' hex D0.
-            x = Adress & "1000C8000102" & HexTekstSigned(Reg_40201N.Text)
+            telegram = Adress & "1000C8000102" & HexTekstSigned(Reg_40201N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             ' The same telegram is written and read back twice. Each write is followed by its own
             ' read-back before the next one, and both writes carry the same value.
             Laesreg_40201_402xx()
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -388,10 +388,10 @@ Private Sub Button202_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "1000C9000102" & HexTekstSigned(Reg_40202N.Text)
+            Dim telegram As String
+            telegram = Adress & "1000C9000102" & HexTekstSigned(Reg_40202N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -409,10 +409,10 @@ Private Sub Button203_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "1000CA000102" & HexTekstSigned(Reg_40203N.Text)
+            Dim telegram As String
+            telegram = Adress & "1000CA000102" & HexTekstSigned(Reg_40203N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -436,10 +436,10 @@ Private Sub Button204_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
                 Buzy = True ' kun en sending ad gangen
-                Dim x As String
-                x = Adress & "1000CB000102" & HexTekstSigned(Reg_40204N.Text)
+                Dim telegram As String
+                telegram = Adress & "1000CB000102" & HexTekstSigned(Reg_40204N.Text)
                 Dim Svar As String
-                Svar = SendTelegram(x)
+                Svar = SendTelegram(telegram)
                 Laesreg_40201_402xx()
                 Nulstil()
                 Wait = False
@@ -463,12 +463,12 @@ Private Sub Button205_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
                 Buzy = True ' kun en sending ad gangen
-                Dim x As String
+                Dim telegram As String
                 ' Only the number parsed by Val reaches the conversion here, the same value the
                 ' range check tested. Any text after that number is dropped.
-                x = Adress & "1000CC000102" & HexTekstSigned(Val(Reg_40205N.Text))
+                telegram = Adress & "1000CC000102" & HexTekstSigned(Val(Reg_40205N.Text))
                 Dim Svar As String
-                Svar = SendTelegram(x)
+                Svar = SendTelegram(telegram)
                 Laesreg_40201_402xx()
                 Nulstil()
                 Wait = False
@@ -487,10 +487,10 @@ Private Sub Button206_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "1000CD000102" & HexTekstSigned(Reg_40206N.Text)
+            Dim telegram As String
+            telegram = Adress & "1000CD000102" & HexTekstSigned(Reg_40206N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -508,10 +508,10 @@ Private Sub Button207_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "1000CE000102" & HexTekstSigned(Reg_40207N.Text)
+            Dim telegram As String
+            telegram = Adress & "1000CE000102" & HexTekstSigned(Reg_40207N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -529,10 +529,10 @@ Private Sub Button208_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "1000CF000102" & HexTekstSigned(Reg_40208N.Text)
+            Dim telegram As String
+            telegram = Adress & "1000CF000102" & HexTekstSigned(Reg_40208N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -550,10 +550,10 @@ Private Sub Button209_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
 
             Buzy = True ' kun en sending ad gangen
-            Dim x As String
-            x = Adress & "1000D0000102" & HexTekstSigned(Reg_40209N.Text)
+            Dim telegram As String
+            telegram = Adress & "1000D0000102" & HexTekstSigned(Reg_40209N.Text)
             Dim Svar As String
-            Svar = SendTelegram(x)
+            Svar = SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False

@@ -5,7 +5,7 @@ Partial Public Class Form1
     ' hmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmm
     ' Opsætning der sikre hardware linken
     ' hmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmm
-    Dim svartekst As String                    ' Input 
+    Dim SvarTekst As String                    ' Input 
     ''' <summary>
     ''' Class-level Dim fields are Private to the form. String fields start as Nothing until
     ''' assigned, so calling a string method on one before then throws NullReferenceException.

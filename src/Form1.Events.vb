@@ -755,7 +755,7 @@ Partial Public Class Form1
                         Comport.Read(inData, 0, Comport.BytesToRead)
 
                         ' The unit address is taken from the first byte of the reply.
-                        Adress = (Mid(HexTekst(Val(inData(0))), 3, 2))
+                        Adress = Mid(HexTekst(inData(0)), 3, 2)
 
                     End If
                 End Using

@@ -107,20 +107,20 @@ Partial Public Class Form1
                     ' Only bytes that arrive within this wait are read. A late or partial reply
                     ' fails the checksum.
                     DelayMS(100)
-                    BytesToRead = (.BytesToRead)
+                    BytesToRead = .BytesToRead
                     If BytesToRead > 0 Then
-                        Dim New_Modtaget(BytesToRead - 1 + 1) As Byte
+                        Dim New_Modtaget(BytesToRead) As Byte
                         .Read(New_Modtaget, 0, BytesToRead)
                         ' The received CRC is the last two bytes, low byte first. It is kept as
                         ' hex text in that order.
-                        ChkSumModtaget = Hex(Val(New_Modtaget(BytesToRead - 2)))
+                        ChkSumModtaget = Hex(New_Modtaget(BytesToRead - 2))
                         If Len(ChkSumModtaget) = 1 Then ChkSumModtaget = "0" + ChkSumModtaget
-                        S_CRC_Chk = Hex(Val(New_Modtaget(BytesToRead - 1)))
+                        S_CRC_Chk = Hex(New_Modtaget(BytesToRead - 1))
                         If Len(S_CRC_Chk) = 1 Then S_CRC_Chk = "0" + S_CRC_Chk
                         ReadArray = ChkSumModtaget + S_CRC_Chk
                         'Der beregnes en ny Chksum baseret på de modtagne data-
                         CalcChk = CRC(New_Modtaget, BytesToRead - 2)
-                        ChkSumCalc = HexTekst(Val(CalcChk))
+                        ChkSumCalc = HexTekst(CalcChk)
                         ' Swap into low-then-high order so the result can be compared with
                         ' ReadArray.
                         S_CRC_Chk = Mid(ChkSumCalc, 1, 2)
@@ -134,9 +134,9 @@ Partial Public Class Form1
                             For L_hex = 0 To BytesToRead - 2
                                 If Len(Hex(New_Modtaget(L_hex))) < 2 Then
                                     'Tilføjer nul foran
-                                    SvarTekst = SvarTekst + "0" + Hex(Val(New_Modtaget(L_hex)))
+                                    SvarTekst = SvarTekst + "0" + Hex(New_Modtaget(L_hex))
                                 Else
-                                    SvarTekst = SvarTekst + Hex(Val(New_Modtaget(L_hex)))
+                                    SvarTekst = SvarTekst + Hex(New_Modtaget(L_hex))
                                 End If
                             Next
                         Else
@@ -217,7 +217,7 @@ Partial Public Class Form1
             ' Write-multiple telegram: function 10, register offset 0002 (40003 - 40001), 0001
             ' register, 02 data bytes, then the value.
             Dim telegram As String = Adress + "1000020001" + "02" + HexTekst(Reg_40003N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -233,7 +233,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000030001" + "02" + HexTekst(Reg_40004N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -252,7 +252,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000050001" + "02" + HexTekst(Reg_40006N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             ' Baud changes only after the write, so the write itself goes out at the old speed and
             ' later telegrams use the new one.
             Baud = Reg_40006N.Text
@@ -273,12 +273,12 @@ Partial Public Class Form1
             ' First move the unit from its current address to 247 (00F7), the highest unit address
             ' allowed.
             Dim telegram As String = Adress + "100006000102" & "00F7"
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
 
             ' The second telegram must go to F7, because the first one moved the unit there. It
             ' then sets the address that was entered.
             Dim telegram1 As String = "F7" + "100006000102" + HexTekst(Reg_40007N.Text)
-            Dim Reg1 As String = SendTelegram(telegram1)
+            SendTelegram(telegram1)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -304,7 +304,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000070001" + "02" + HexTekst(Reg_40008N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             ' Parity is set after the write, so the write goes out in the old framing. For 0-3 the
             ' hex text reads back as the same number.
             Parity = Val(HexTekst(Reg_40008N.Text))
@@ -323,7 +323,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000080001" + "02" + HexTekst(Reg_40009N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -341,7 +341,7 @@ Partial Public Class Form1
             ' Registers written through HexTekstSigned take signed values. The others go through
             ' HexTekst.
             Dim telegram As String = Adress + "1000090001" + "02" + HexTekstSigned(Reg_40010N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -357,7 +357,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "10000A0001" + "02" + HexTekst(Reg_40011N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -373,7 +373,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "10000B0001" + "02" + HexTekst(Reg_40012N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -389,7 +389,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "10000C0001" + "02" + HexTekstSigned(Reg_40013N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -405,7 +405,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "10000D0001" + "02" + HexTekst(Reg_40014N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -421,7 +421,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "10000E0001" + "02" + HexTekst(Reg_40015N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -437,7 +437,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "10000F0001" + "02" + HexTekstSigned(Reg_40016N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -453,7 +453,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000100001" + "02" + HexTekstSigned(Reg_40017N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -469,7 +469,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000110001" + "02" + HexTekstSigned(Reg_40018N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -491,7 +491,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000120001" + "02" + HexTekstSigned(Reg_40019N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -511,7 +511,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000130001" + "02" + HexTekstSigned(Reg_40020N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -527,7 +527,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000140001" + "02" + HexTekstSigned(Reg_40021N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -543,7 +543,7 @@ Partial Public Class Form1
         If Not (Buzy) Then
             Buzy = True
             Dim telegram As String = Adress + "1000150001" + "02" + HexTekstSigned(Reg_40022N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -561,7 +561,7 @@ Partial Public Class Form1
             ' The allowed range runs from -500 to 500, so this register must be sent through
             ' HexTekstSigned.
             Dim telegram As String = Adress + "1000160001" + "02" + HexTekstSigned(Reg_40023N.Text)
-            Dim Reg As String = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False

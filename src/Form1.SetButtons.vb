@@ -20,8 +20,7 @@ Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.Even
             ' for one register of two bytes, so the value must fit in 16 bits; every range checked
             ' in this form, from -500 up to 1200, does.
             telegram = Adress & "100017000102" & HexTekstSigned(Reg_40024N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             ' Registers of the 400xx block are read back with LaesReg_40001_401xx, and those of
             ' 402xx with Laesreg_40201_402xx. Each handler reads back the block its register
             ' belongs to. The read-back runs before Nulstil, which empties the input fields.
@@ -44,8 +43,7 @@ Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100018000102" & HexTekstSigned(Reg_40025N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -71,8 +69,7 @@ Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100019000102" & HexTekstSigned(Reg_40026N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -95,8 +92,7 @@ Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "10001A000102" & HexTekstSigned(Reg_40027N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -119,8 +115,7 @@ Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "10001B000102" & HexTekstSigned(Reg_40028N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -143,8 +138,7 @@ Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "10001C000102" & HexTekstSigned(Reg_40029N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -167,8 +161,7 @@ Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "10001D000102" & HexTekstSigned(Reg_40030N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -191,8 +184,7 @@ Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "10001E000102" & HexTekstSigned(Reg_40031N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -212,8 +204,7 @@ Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "10001F000102" & HexTekstSigned(Reg_40032N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -232,8 +223,7 @@ Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100020000102" & HexTekstSigned(Reg_40033N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -253,8 +243,7 @@ Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100021000102" & HexTekstSigned(Reg_40034N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -279,8 +268,7 @@ Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100022000102" & HexTekstSigned(Reg_40035N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -300,8 +288,7 @@ Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100023000102" & HexTekstSigned(Reg_40036N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -321,8 +308,7 @@ Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100024000102" & HexTekstSigned(Reg_40037N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -342,8 +328,7 @@ Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.Even
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "100025000102" & HexTekstSigned(Reg_40038N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             LaesReg_40001_401xx()
             Nulstil()
             Wait = False
@@ -365,12 +350,11 @@ Private Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.Eve
             ' The 402xx block follows the same rule: 40201 - 40001 = 200 = hex C8, and 40209 gives
             ' hex D0.
             telegram = Adress & "1000C8000102" & HexTekstSigned(Reg_40201N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             ' The same telegram is written and read back twice. Each write is followed by its own
             ' read-back before the next one, and both writes carry the same value.
             Laesreg_40201_402xx()
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -390,8 +374,7 @@ Private Sub Button202_Click(ByVal sender As System.Object, ByVal e As System.Eve
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "1000C9000102" & HexTekstSigned(Reg_40202N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -411,8 +394,7 @@ Private Sub Button203_Click(ByVal sender As System.Object, ByVal e As System.Eve
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "1000CA000102" & HexTekstSigned(Reg_40203N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -438,8 +420,7 @@ Private Sub Button204_Click(ByVal sender As System.Object, ByVal e As System.Eve
                 Buzy = True ' kun en sending ad gangen
                 Dim telegram As String
                 telegram = Adress & "1000CB000102" & HexTekstSigned(Reg_40204N.Text)
-                Dim Svar As String
-                Svar = SendTelegram(telegram)
+                SendTelegram(telegram)
                 Laesreg_40201_402xx()
                 Nulstil()
                 Wait = False
@@ -467,8 +448,7 @@ Private Sub Button205_Click(ByVal sender As System.Object, ByVal e As System.Eve
                 ' Only the number parsed by Val reaches the conversion here, the same value the
                 ' range check tested. Any text after that number is dropped.
                 telegram = Adress & "1000CC000102" & HexTekstSigned(Val(Reg_40205N.Text))
-                Dim Svar As String
-                Svar = SendTelegram(telegram)
+                SendTelegram(telegram)
                 Laesreg_40201_402xx()
                 Nulstil()
                 Wait = False
@@ -489,8 +469,7 @@ Private Sub Button206_Click(ByVal sender As System.Object, ByVal e As System.Eve
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "1000CD000102" & HexTekstSigned(Reg_40206N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -510,8 +489,7 @@ Private Sub Button207_Click(ByVal sender As System.Object, ByVal e As System.Eve
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "1000CE000102" & HexTekstSigned(Reg_40207N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -531,8 +509,7 @@ Private Sub Button208_Click(ByVal sender As System.Object, ByVal e As System.Eve
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "1000CF000102" & HexTekstSigned(Reg_40208N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False
@@ -552,8 +529,7 @@ Private Sub Button209_Click(ByVal sender As System.Object, ByVal e As System.Eve
             Buzy = True ' kun en sending ad gangen
             Dim telegram As String
             telegram = Adress & "1000D0000102" & HexTekstSigned(Reg_40209N.Text)
-            Dim Svar As String
-            Svar = SendTelegram(telegram)
+            SendTelegram(telegram)
             Laesreg_40201_402xx()
             Nulstil()
             Wait = False

@@ -2,48 +2,22 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ' hmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmm
+    ' ----------------------------------------------------------------------------------------------------
     ' Opsætning der sikre hardware linken
-    ' hmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmmm
+    ' ----------------------------------------------------------------------------------------------------
     Dim SvarTekst As String                    ' Input 
-    ''' <summary>
-    ''' Class-level Dim fields are Private to the form. String fields start as Nothing until
-    ''' assigned, so calling a string method on one before then throws NullReferenceException.
-    ''' </summary>
     Dim Adress As String                      ' Adresse
     Dim Baud As String                         ' Baud
-    ''' <summary>
-    ''' Parity and ActiveComPort are Int32, the same type as Integer, and both start at 0.
-    ''' </summary>
     Dim Parity As Int32                        ' Parity
     Dim ActiveComPort As Int32                 ' IntCom
-    ''' <summary>
-    ''' Booleans start as False, so the form opens with both flags cleared until code sets them.
-    ''' </summary>
     Dim Buzy As Boolean                        ' Rx buzy 
-    Dim Wait As Boolean                        ' Waiting for sales
-    ''' <summary>
-    ''' Mode and Mode_file start at 0 until something assigns them.
-    ''' </summary>
+    Dim Wait As Boolean                        ' Waiting for a value to be set
     Dim Mode As Integer
     Dim Mode_file As Integer
-    ''' <summary>
-    ''' Upper bound 250 gives 251 slots, indices 0 through 250, and any index above 250 throws
-    ''' IndexOutOfRangeException. Every slot holds Nothing until it is assigned, so code reading it
-    ''' before a fill must allow for Nothing.
-    ''' </summary>
     Dim Register(250) As String                  ' Array
-    ''' <summary>
-    ''' Ver starts at 0 and VerHex at Nothing. Nothing here keeps the two in step, so each one is
-    ''' valid only after it is assigned.
-    ''' </summary>
     Dim Ver As Integer
     Dim VerHex As String
 
-    ''' <summary>
-    ''' InitializeComponent must run first. Every control field below is Nothing until it assigns
-    ''' them, and WithEvents handlers attach at that moment.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -51,12 +25,7 @@ Partial Public Class Form1
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally makes sure the base form still releases its handle and child controls even
-        ' if disposing the component container throws.
         Try
-            ' components stays Nothing when the designer has added no non-visual components, hence
-            ' the check. They are released only on an explicit Dispose call, never when disposing
-            ' is False during finalization.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
@@ -68,11 +37,6 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Assigning a control to a WithEvents field hooks up every Handles clause for it. Assigning a
-    ''' different control unhooks the old one, so replacing one of these at runtime moves its
-    ''' handlers to the new control.
-    ''' </summary>
     Friend WithEvents Reg_30001 As System.Windows.Forms.TextBox
     Friend WithEvents Reg_30002 As System.Windows.Forms.TextBox
     Friend WithEvents Reg_30003 As System.Windows.Forms.TextBox
@@ -108,10 +72,6 @@ Partial Public Class Form1
     Friend WithEvents Reg_40203 As System.Windows.Forms.TextBox
     Friend WithEvents Reg_40202 As System.Windows.Forms.TextBox
     Friend WithEvents Reg_40201 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Boxes with an N suffix are separate controls from the box of the same number without it.
-    ''' Renaming either one breaks any Handles clause or code that refers to it by that name.
-    ''' </summary>
     Friend WithEvents Reg_40206N As System.Windows.Forms.TextBox
     Friend WithEvents Reg_40205N As System.Windows.Forms.TextBox
     Friend WithEvents Reg_40204N As System.Windows.Forms.TextBox
@@ -180,10 +140,6 @@ Partial Public Class Form1
     Friend WithEvents Reg_40003N As System.Windows.Forms.TextBox
     Friend WithEvents Reg_40038 As System.Windows.Forms.TextBox
     Friend WithEvents Reg_40038N As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' These declarations use bare Button and TextBox. They resolve only through a project-level
-    ''' import of System.Windows.Forms, because this file has no Imports statement.
-    ''' </summary>
     Friend WithEvents Button38 As Button
     Friend WithEvents Button6 As Button
     Friend WithEvents Reg_40006N As TextBox
